@@ -868,7 +868,7 @@ Partial Class Form1
         Me.Button78.Name = "Button78"
         Me.Button78.Size = New System.Drawing.Size(303, 59)
         Me.Button78.TabIndex = 80
-        Me.Button78.Tag = " 603"
+        Me.Button78.Tag = "603"
         Me.Button78.UseVisualStyleBackColor = True
         '
         'Button29

@@ -51,6 +51,8 @@ Public Class Form1Tests
             Assert.Equal("100", form.Label1.Text)
             Raise(form.Button104, "OnMouseLeave", EventArgs.Empty)
             Assert.Equal("", form.Label1.Text)
+            Raise(form.Button78, "OnMouseHover", EventArgs.Empty)
+            Assert.Equal("603", form.Label1.Text)
 
             form.Button105.PerformClick()
             Raise(form.Button104, "OnMouseHover", EventArgs.Empty)
