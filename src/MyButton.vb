@@ -5,8 +5,7 @@ Public Class MyButton
         ' Untagged buttons leave the label unchanged; mainform must be assigned before any hover
         ' or leave.
         If Me.Tag IsNot Nothing Then
-            Dim slabel As String = CStr(Me.Tag)
-            mainform.Label1.Text = slabel
+            mainform.Label1.Text = Me.Tag
         End If
     End Sub
 
